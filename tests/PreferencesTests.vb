@@ -123,4 +123,40 @@ Public Class PreferencesTests
         Assert.That(page.Location, Does.Not.Contain("preferences"))
         Assert.That(Server.Scalar("SELECT PasswordVisible FROM UserPreferences WHERE UserID = ''"), [Is].True)
     End Sub
+    ' Rules the jobs rest on.
+    <Test>
+    Public Sub EmptyIdleTimeIsRefusedAndNothingIsSaved()
+        PostBack("RadTabStrip1", "2")
+        PostBack("SaveButton", "", "BEAutoLogoutIdle", "")
+        StringAssert.Contains("Please enter the Browser Extension idle time", page.Html)
+        Assert.That(Server.Scalar("SELECT count(*) FROM UserPreferences WHERE UserID = ''"), [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub DeleteOnTheSecondGridPageRemovesThatPagesRow()
+        Server.Scalar("INSERT INTO IgnoredURLs (UserID, URL) SELECT '', 'u' || lpad(n::text, 2, '0') || '.example.com' FROM generate_series(0, 10) n")
+        PostBack("RadTabStrip1", "2")
+        Assert.That(IgnoredUrls().Length, [Is].EqualTo(10))
+        PostBack("RadGrid1", "Next")
+        Assert.That(IgnoredUrls(), [Is].EqualTo({"u10.example.com"}))
+        PostBack("RadGrid1$i0$RadMenu1", "0:0")
+        Assert.That(Server.Scalar("SELECT count(*) FROM IgnoredURLs WHERE UserID = '' AND URL = 'u10.example.com'"), [Is].EqualTo(0))
+        Assert.That(Server.Scalar("SELECT count(*) FROM IgnoredURLs WHERE UserID = ''"), [Is].EqualTo(10))
+    End Sub
+
+    <Test>
+    Public Sub AnotherUsersPreferencesAndUrlsAreNeitherShownNorChanged()
+        Server.Scalar("DELETE FROM UserPreferences WHERE UserID = 'someone'; DELETE FROM IgnoredURLs WHERE UserID = 'someone'; " &
+            "INSERT INTO IgnoredURLs (UserID, URL) VALUES ('someone', 'theirs.example.com'); " &
+            "INSERT INTO UserPreferences (UserID, PasswordVisible, AutoGeneratePassword, EnableSearchStickiness, ShowActionsToolbar, SortPasswordListGrids, " &
+            "SortHomeFolderGrids, DefaultPasswordListTemplate, DefaultPasswordListTemplatePermissions, Locale, ColorTheme, BEAutoLogoutAfterClose, BEAutoLogoutIdle) " &
+            "SELECT 'someone', true, true, true, true, 'UserName', 'TreePath', 'Standard', 'Modify', 'de-DE', 'MyOwn', true, 30")
+        page = Reopened()
+        Assert.That(page.Value("LocaleComboBox"), [Is].EqualTo("en-US"))
+        PostBack("RadTabStrip1", "2")
+        Assert.That(page.Value("BEAutoLogoutIdle"), [Is].EqualTo("0"))
+        Assert.That(IgnoredUrls(), [Is].Empty)
+        PostBack("SaveButton", "", "BEAutoLogoutIdle", "5")
+        Assert.That(Server.Scalar("SELECT BEAutoLogoutIdle FROM UserPreferences WHERE UserID = 'someone'"), [Is].EqualTo(30))
+    End Sub
 End Class
