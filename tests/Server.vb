@@ -7,6 +7,8 @@ Imports Npgsql
 Public Class Server
     Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", ".."))
     Private Shared fastCgi As Process
+    Private Shared ReadOnly ConnectionString As String = XDocument.Load(Path.Combine(Root, "src", "web.config")).Descendants("add").
+        First(Function(add) add.Attribute("name")?.Value = "ConnectionString").Attribute("connectionString").Value
 
     <OneTimeSetUp>
     Public Sub Start()
@@ -37,9 +39,7 @@ Public Class Server
 
     ''' <summary>The first column of the first row that a query on the page's database returns.</summary>
     Public Shared Function Scalar(sql As String) As Object
-        Dim connectionString As String = XDocument.Load(Path.Combine(Root, "src", "web.config")).Descendants("add").
-            First(Function(add) add.Attribute("name")?.Value = "ConnectionString").Attribute("connectionString").Value
-        Using connection As New NpgsqlConnection(connectionString), command As New NpgsqlCommand(sql, connection)
+        Using connection As New NpgsqlConnection(ConnectionString), command As New NpgsqlCommand(sql, connection)
             connection.Open()
             Return command.ExecuteScalar()
         End Using
