@@ -951,7 +951,7 @@ Partial Public Class preferences_default_aspx
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "RegularExpressionValidator1"
         ctrl.ControlToValidate = "BEAutoLogoutIdle"
-        ctrl.ValidationExpression = "^\d+$"
+        ctrl.ValidationExpression = "^[0-9]{1,9}$"
         ctrl.ErrorMessage = "The Browser Extension idle time must be a whole number of minutes (0 disables it)."
         ctrl.Display = ValidatorDisplay.None
         Return ctrl

@@ -96,6 +96,8 @@ Public Class PreferencesTests
 
         PostBack("SaveButton", "", "BEAutoLogoutIdle", "ten")
         StringAssert.Contains("whole number of minutes", page.Html)
+        PostBack("SaveButton", "", "BEAutoLogoutIdle", "99999999999")
+        StringAssert.Contains("whole number of minutes", page.Html)
         Assert.That(Server.Scalar("SELECT BEAutoLogoutIdle FROM UserPreferences WHERE UserID = ''"), [Is].EqualTo(15))
         page = Reopened()
         PostBack("RadTabStrip1", "2")
