@@ -109,14 +109,14 @@ Public Class PreferencesTests
     Public Sub IgnoredUrlsAreAddedAndDeleted()
         PostBack("RadTabStrip1", "2")
         PostBack("AddButton", "", "URL", "one.example.com")
-        PostBack("AddButton", "", "URL", "two.example.com")
+        PostBack("AddButton", "", "URL", "two.example.com/<x>")
         PostBack("AddButton", "", "URL", "")
         Assert.That(IgnoredUrls(), [Is].EqualTo({"one.example.com", "two.example.com"}))
         Assert.That(Server.Scalar("SELECT count(*) FROM IgnoredURLs WHERE UserID = ''"), [Is].EqualTo(2))
 
         PostBack("RadGrid1$i0$RadMenu1", "0:0")
         Assert.That(IgnoredUrls(), [Is].EqualTo({"two.example.com"}))
-        Assert.That(Server.Scalar("SELECT URL FROM IgnoredURLs WHERE UserID = ''"), [Is].EqualTo("two.example.com"))
+        Assert.That(Server.Scalar("SELECT URL FROM IgnoredURLs WHERE UserID = ''"), [Is].EqualTo("two.example.com/<x>"))
     End Sub
 
     <Test>

@@ -81,8 +81,8 @@ Public Class preferences_default
     ' Named by the head's script and the AJAX settings; no tab of this page places it.
     Protected WithEvents AuthenticationOption As New RadioButtonList() With {.ID = "AuthenticationOption"}
 
-    ' Mono's System.Web has no Control.ValidateRequestMode, which the compiled page sets before it runs; Mono
-    ' validates no input of a precompiled page, so the mode is only kept.
+    ' Mono's System.Web has no Control.ValidateRequestMode, which the compiled page sets before it runs; with
+    ' web.config's requestValidationMode 2.0 Mono validates no input of a precompiled page, so the mode is only kept.
     Public Shadows Property ValidateRequestMode As ValidateRequestMode
 
     Private ReadOnly Property ConnectionString As String
